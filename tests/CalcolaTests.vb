@@ -47,4 +47,92 @@ Public Class CalcolaTests
                 Assert.Equal(" 165", f.lblLDLr.Text)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ColourBandsOfScoreAndCuore()
+        Run(Sub()
+                Dim f = Forms.frmChdRisk
+                For Each band In {({0.5, 0, 192, 0}), ({1, 128, 255, 128}), ({4.9, 255, 128, 0}), ({15, 128, 0, 0})}
+                    f.ColoriRS(band(0))
+                    Assert.Equal(RGB(band(1), band(2), band(3)), CInt(SfondoRS))
+                Next
+                ' Where two CUORE bands overlap, the later wins: 10.5 is yellow.
+                For Each band In {({4.9, 128, 255, 128}), ({5, 0, 128, 0}), ({10.5, 255, 255, 128}), ({20, 192, 0, 0}), ({31, 192, 0, 192})}
+                    f.ColoriRC(band(0))
+                    Assert.Equal(RGB(band(1), band(2), band(3)), CInt(SfondoRC))
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CuoreGradesTheEvaluation()
+        Run(Sub()
+                Dim f = Patient("40", "115", "75", "180", "60", "100", female:=True)
+                f.cmdCalcola.PerformClick()
+                Assert.Equal("Rischio multifattoriale: Grado I", f.txtRCuore.Text)
+                Assert.StartsWith("PAZIENTE A RISCHIO NORMALE.  ", f.txtValutazione.Text)
+                Assert.Equal("Nessun provvedimento terapeutico necessario.", f.txtObiettivi.Text)
+                f.chkFumo.Checked = True
+                Patient("68", "175", "95", "280", "35", "150").cmdCalcola.PerformClick()
+                Assert.Equal("Rischio multifattoriale: Grado VI", f.txtRCuore.Text)
+                Assert.StartsWith("PAZIENTE A RISCHIO MOLTO ALTO.  ", f.txtValutazione.Text)
+                Assert.Contains("TERAPIA ANTIAGGREGANTE", f.txtObiettivi.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PressureGrades()
+        Run(Sub()
+                Dim f = Forms.frmChdRisk
+                For Each grade In {({"120", "80", "0", "Pressione arteriosa ottimale. "}), ({"135", "87", "2", "Pressione arteriosa normale-alta. "}),
+                                   ({"145", "95", "4", "Ipertensione lieve (Grado 1). "}), ({"185", "100", "6", "Ipertensione grave (Grado 3). "}),
+                                   ({"165", "85", "8", "Ipertensione sistolica isolata. "}), ({"130", "92", "9", "Ipertensione diastolica isolata. "})}
+                    Patient("50", grade(0), grade(1), "200", "50", "100").cmdCalcola.PerformClick()
+                    Assert.Equal(CShort(grade(2)), GradoPA)
+                    Assert.Contains(grade(3), f.txtValutazione.Text)
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MetabolicSyndromeNeedsThreeCriteriaWithTheThresholdsOfTheSex()
+        Run(Sub()
+                Dim f = Patient("50", "125", "80", "200", "45", "160", gli:="115", vita:="105")
+                f.cmdCalcola.PerformClick()
+                Assert.Contains("Sindrome Metabolica. ", f.txtValutazione.Text)
+                Assert.Contains("SINDROME METABOLICA: ", f.txtObiettivi.Text)
+                Patient("50", "125", "80", "200", "48", "160", vita:="90").cmdCalcola.PerformClick()
+                Assert.Equal(0S, Metab)
+                Patient("50", "125", "80", "200", "48", "160", female:=True, vita:="90").cmdCalcola.PerformClick()
+                Assert.Equal(1S, Metab)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Nota13AndTheGuidelinesFollowTheCheckType()
+        Run(Sub()
+                Dim f = Patient("55", "150", "95", "180", "45", "150")
+                f.cmdCalcola.PerformClick()
+                Assert.Equal("Nota 13 non pertinente: assenza di ipercolesterolemia", f.txtNota13.Text)
+                ' Diabetes makes the note fully supported, first after three months of diet.
+                Patient("55", "150", "95", "240", "45", "150", gli:="130").cmdCalcola.PerformClick()
+                Assert.Equal(2S, Nota13)
+                Assert.StartsWith("Nota 13 non ancora applicabile", f.txtNota13.Text)
+                Assert.Contains("IPERCOLESTEROLEMIA: modificare lo stile di vita (dieta!) per almeno 3 mesi", f.txtObiettivi.Text)
+                f.optTC(1).Checked = True
+                f.cmdCalcola.PerformClick()
+                Assert.Equal("Nota 13 applicabile.", f.txtNota13.Text)
+                Assert.Equal(Color.FromArgb(0, 255, 0).ToArgb(), f.txtNota13.BackColor.ToArgb())
+                Assert.StartsWith("IPERTENSIONE ARTERIOSA: Modificare lo stile di vita ed iniziare la terapia farmacologica fino ad ottenere valori pressori < 130/80. ", f.txtObiettivi.Text)
+                ' Severe cholesterol without diabetes only makes it debatable.
+                Patient("55", "150", "95", "330", "45", "150").cmdCalcola.PerformClick()
+                Assert.Equal(1S, Nota13)
+                Assert.StartsWith("Nota 13 non applicabile alla lettera", f.txtNota13.Text)
+                ' A prior event replaces the evaluation.
+                f.chkDO.Checked = True
+                f.cmdCalcola.PerformClick()
+                Assert.StartsWith("PAZIENTE A RISCHIO MOLTO ALTO.  Non applicabile", f.txtValutazione.Text)
+                Assert.Equal("Nota 13 applicabile.", f.txtNota13.Text)
+            End Sub)
+    End Sub
 End Class
