@@ -17,7 +17,7 @@ Module Module1
         sAdd = "mailto:" & sDest & "?subject=" & sSubject & "&body=" & sBody & "&CC=" & sCC & "&BCC=" & sBCC
         ' A null verb runs the default action registered for the mailto scheme, which opens the
         ' user's default mail program. Handle 0 means there is no owner window.
-        ShellExecute(0, vbNullString, sAdd, 0, 0, vbNormalFocus)
+        ShellExecute(0, vbNullString, sAdd, vbNullString, vbNullString, vbNormalFocus)
     End Sub
 
     ''' <summary>

@@ -1556,7 +1556,7 @@ Partial Class frmChdRisk
         '
         'CVDhelp
         '
-        Me.CVDhelp.HelpNamespace = "D:\Documenti\vb_lavoro\CUORE\CVDRisk.NET\Help\CVDRisk.chm"
+        Me.CVDhelp.HelpNamespace = System.Windows.Forms.Application.StartupPath & "\Help\CVDRisk.chm"
         '
         'frmChdRisk
         '

@@ -212,7 +212,7 @@ Partial Friend Class frmChdRisk
             SfondoRC = RGB(128, 255, 128)
             TestoRC = System.Drawing.ColorTranslator.ToOle(System.Drawing.Color.Black)
         End If
-        ' The bands overlap at 10, 15 and 20, and the later test wins. A value of 10.5 therefore
+        ' The bands overlap at 10, 15, 20 and 30, and the later test wins. A value of 10.5 therefore
         ' ends up yellow, not green.
         If RC >= 5 And RC < 11 Then
             SfondoRC = RGB(0, 128, 0)
@@ -230,13 +230,13 @@ Partial Friend Class frmChdRisk
             SfondoRC = RGB(192, 0, 0)
             TestoRC = System.Drawing.ColorTranslator.ToOle(System.Drawing.Color.White)
         End If
-        If RC >= 31 Then
+        If RC >= 30 Then
             SfondoRC = RGB(192, 0, 192)
             TestoRC = System.Drawing.ColorTranslator.ToOle(System.Drawing.Color.White)
         End If
     End Sub
     Private Sub cmdAiuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAiuto.Click
-        System.Windows.Forms.Help.ShowHelp(Me, "D:\Documenti\vb_lavoro\CUORE\CVDRisk.NET\Help\CVDRisk.chm")
+        System.Windows.Forms.Help.ShowHelp(Me, Application.StartupPath & "\Help\CVDRisk.chm")
     End Sub
 
     Private Sub frmChdRisk_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown

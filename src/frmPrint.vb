@@ -54,6 +54,7 @@ Friend Class frmPrint
 
         ' Assigned after the dialog has closed, so the A5 paper and margins are in place when
         ' Print raises PrintPage.
+        SettaggiPagina.PrinterSettings = docToPrint.PrinterSettings
         docToPrint.DefaultPageSettings = SettaggiPagina
 
 
@@ -300,7 +301,7 @@ Friend Class frmPrint
             StrTextOut = strText.Substring(0, numchars)
             e.Graphics.DrawString(StrTextOut, FontSign, Brushes.Black, rectangle, StrFmt)
 
-            sngTopMargin = sngTopMargin + lineheight * 5
+            sngTopMargin = sngTopMargin + lineheight * 6
 
 
             strText = StrLine
@@ -328,7 +329,7 @@ Friend Class frmPrint
             StrTextOut = strText.Substring(0, numchars)
             e.Graphics.DrawString(StrTextOut, FontSign, Brushes.Black, rectangle2, StrFmt)
 
-            sngTopMargin = sngTopMargin + lineheight * 11
+            sngTopMargin = sngTopMargin + lineheight * 14
 
             strText = StrLine
             e.Graphics.DrawString(strText, Font, Brushes.Crimson, sngLeftMargin, sngTopMargin)
@@ -357,6 +358,7 @@ Friend Class frmPrint
 
             ' Only one page is ever printed. Anything that does not fit is lost.
             e.HasMorePages = False
+            FontInt.Dispose() : Font.Dispose() : FontHead.Dispose() : FontSign.Dispose() : FontSmall.Dispose() : FontNote.Dispose() : FontFoot.Dispose() : StrFmt.Dispose()
         End If
 
         'DEFINISCE IL FORMATO DI PAGINA IN BASE AL TIPO DI CARTA SELEZIONATA
@@ -537,7 +539,7 @@ Friend Class frmPrint
             StrTextOut = strText.Substring(0, numchars)
             e.Graphics.DrawString(StrTextOut, FontSign, Brushes.Black, rectangle, StrFmt)
 
-            sngTopMargin = sngTopMargin + lineheight * 5
+            sngTopMargin = sngTopMargin + lineheight * 6
 
 
             strText = StrLine
@@ -569,6 +571,7 @@ Friend Class frmPrint
             e.Graphics.DrawString(strText, FontFoot, Brushes.Black, sngLeftMargin + 80, sngBottomMargin)
 
             e.HasMorePages = False
+            FontInt.Dispose() : Font.Dispose() : FontHead.Dispose() : FontSign.Dispose() : FontSmall.Dispose() : FontNote.Dispose() : FontFoot.Dispose() : StrFmt.Dispose()
         End If
 
 

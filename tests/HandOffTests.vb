@@ -16,6 +16,6 @@ Public Class HandOffTests
     <Fact>
     Public Sub AiutoAsksTheHelpViewerForTheHelpFile()
         Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", "echo")
-        Run(Sub() Assert.EndsWith("/Help/CVDRisk.chm" & vbLf, StandardOutput(Sub() Forms.frmChdRisk.cmdAiuto.PerformClick())))
+        Run(Sub() Assert.Equal(Application.StartupPath & "/Help/CVDRisk.chm" & vbLf, StandardOutput(Sub() Forms.frmChdRisk.cmdAiuto.PerformClick())))
     End Sub
 End Class

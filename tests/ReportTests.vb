@@ -65,9 +65,9 @@ Public Class ReportTests
                 f.cmdStampa.Enabled = True
                 f.cmdStampa.PerformClick()
                 Assert.True(Forms.frmPrint.Visible)
-                ' Paper, margins, then where the layout puts letterhead, name, CUORE and SCORE risks, evaluation and goals.
-                For Each paper In {(New Size(827, 1169), New Rectangle(100, 100, 627, 969), True, {100, 100, 100, 260, 150, 361, 150, 466, 100, 571, 100, 704}),
-                                    (New Size(583, 827), New Rectangle(50, 50, 483, 747), False, {50, 50, 50, 165, 110, 251, 110, 341, 50, 431, 50, 549})}
+                ' Paper, margins, then where the layout puts letterhead, name, CUORE and SCORE risks, evaluation, goals and, on A4, the comments below the goals box.
+                For Each paper In {(New Size(827, 1169), New Rectangle(100, 100, 627, 969), True, {100, 100, 100, 260, 150, 361, 150, 466, 100, 571, 100, 719, 100, 944}),
+                                    (New Size(583, 827), New Rectangle(50, 50, 483, 747), False, {50, 50, 50, 165, 110, 251, 110, 341, 50, 431, 50, 564})}
                     Dim report = Page(paper.Item1, paper.Item2, paper.Item3, Not paper.Item3)
                     Dim at = Function(n As Integer) New RectangleF(paper.Item4(2 * n), paper.Item4(2 * n + 1), paper.Item2.Right - paper.Item4(2 * n), 90)
                     Assert.True(Shows(report, paper.Item1, IntRiga0 + IntRiga1, FontStyle.Bold Or FontStyle.Italic, 12, at(0)))
@@ -77,6 +77,7 @@ Public Class ReportTests
                     Assert.True(Shows(report, paper.Item1, "Rischio multifattoriale: moderato. Ipertensione lieve (Grado 1).", FontStyle.Regular, 10, at(4)))
                     Assert.True(Shows(report, paper.Item1, "IPERTENSIONE ARTERIOSA: Modificare lo stile di vita e ripetere", FontStyle.Regular, 10, at(5)))
                     Assert.False(Shows(report, paper.Item1, "Sig.      Mario Verdi", FontStyle.Bold, 12, at(1)))
+                    If paper.Item3 Then Assert.True(Shows(report, paper.Item1, "Commenti e prescrizioni:", FontStyle.Bold, 12, at(6)))
                 Next
                 Assert.DoesNotContain(True, Page(New Size(827, 1169), New Rectangle(100, 100, 627, 969), False, False))
             End Sub)
