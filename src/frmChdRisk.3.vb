@@ -236,7 +236,7 @@ Partial Friend Class frmChdRisk
         End If
     End Sub
     Private Sub cmdAiuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAiuto.Click
-        System.Windows.Forms.Help.ShowHelp(Me, Application.StartupPath & "\Help\CVDRisk.chm")
+        System.Windows.Forms.Help.ShowHelp(Me, CVDhelp.HelpNamespace)
     End Sub
 
     Private Sub frmChdRisk_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
