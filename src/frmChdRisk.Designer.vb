@@ -93,6 +93,58 @@ Option Explicit On
 	''' Handles.
 	''' </summary>
 	Public WithEvents CVDhelp As System.Windows.Forms.HelpProvider
+	Public WithEvents Label5 As System.Windows.Forms.Label
+	Public WithEvents lblSCORE As System.Windows.Forms.Label
+	Public WithEvents Label1 As System.Windows.Forms.Label
+	Public WithEvents frmSCORE As System.Windows.Forms.GroupBox
+	Public WithEvents cmdInfo As System.Windows.Forms.Button
+	Public WithEvents cmdAiuto As System.Windows.Forms.Button
+	Public WithEvents cmdCalcola As System.Windows.Forms.Button
+	Public WithEvents txtPAS As System.Windows.Forms.MaskedTextBox
+	Public WithEvents txtEta As System.Windows.Forms.MaskedTextBox
+	Public WithEvents txtRFram As System.Windows.Forms.TextBox
+	Public WithEvents txtRelFram As System.Windows.Forms.TextBox
+	Public WithEvents txt70Fram As System.Windows.Forms.TextBox
+	Public WithEvents txt60Fram As System.Windows.Forms.TextBox
+	Public WithEvents txt50Fram As System.Windows.Forms.TextBox
+	Public WithEvents txtFram10 As System.Windows.Forms.TextBox
+	Public WithEvents Label7 As System.Windows.Forms.Label
+	Public WithEvents Label6 As System.Windows.Forms.Label
+	Public WithEvents lbl70Fram As System.Windows.Forms.Label
+	Public WithEvents lbl60Fram As System.Windows.Forms.Label
+	Public WithEvents lbl50Fram As System.Windows.Forms.Label
+	Public WithEvents lblProiezFram As System.Windows.Forms.Label
+	Public WithEvents lblRelFram As System.Windows.Forms.Label
+	Public WithEvents lblPercent As System.Windows.Forms.Label
+	Public WithEvents frmRischio As System.Windows.Forms.GroupBox
+	Public WithEvents chkDO As System.Windows.Forms.CheckBox
+	Public WithEvents chkTer As System.Windows.Forms.CheckBox
+	Public WithEvents chkAlb As System.Windows.Forms.CheckBox
+	Public WithEvents chkIVS As System.Windows.Forms.CheckBox
+	Public WithEvents chkPlacche As System.Windows.Forms.CheckBox
+	Public WithEvents chkFumo As System.Windows.Forms.CheckBox
+	Public WithEvents frmAnamnesi As System.Windows.Forms.GroupBox
+	Public WithEvents txtHDL As System.Windows.Forms.MaskedTextBox
+	Public WithEvents txtTrig As System.Windows.Forms.MaskedTextBox
+	Public WithEvents txtCol As System.Windows.Forms.MaskedTextBox
+	Public WithEvents lblLDLr As System.Windows.Forms.Label
+	Public WithEvents lblCol As System.Windows.Forms.Label
+	Public WithEvents lblTrig As System.Windows.Forms.Label
+	Public WithEvents lblLDL As System.Windows.Forms.Label
+	Public WithEvents lblHDL As System.Windows.Forms.Label
+	Public WithEvents frmLipidi As System.Windows.Forms.GroupBox
+	Public WithEvents obF As System.Windows.Forms.RadioButton
+	Public WithEvents obM As System.Windows.Forms.RadioButton
+	Public WithEvents frmSex As System.Windows.Forms.GroupBox
+	Public WithEvents txtPAD As System.Windows.Forms.MaskedTextBox
+	Public WithEvents lblDiastolica As System.Windows.Forms.Label
+	Public WithEvents lblSistolica As System.Windows.Forms.Label
+	Public WithEvents frmPA As System.Windows.Forms.GroupBox
+	Public WithEvents frmNome As System.Windows.Forms.GroupBox
+	Public WithEvents lblEta As System.Windows.Forms.Label
+	Public WithEvents frmEta As System.Windows.Forms.GroupBox
+	Public WithEvents Label3 As System.Windows.Forms.Label
+	Public WithEvents optTC As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
 #End Region
 
 End Class
