@@ -11,8 +11,6 @@ Partial Friend Class frmChdRisk
 	
     Private Sub cmdIntesta_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdIntesta.Click
         frmIntesta.Show()
-        Dim s As String
-        s = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
     End Sub
 	
     Private Sub cmdStampa_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdStampa.Click

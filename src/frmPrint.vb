@@ -1,7 +1,6 @@
 Imports System.Drawing.Printing
 Imports System.Drawing
 Imports System.Windows.Forms
-Imports System.Object
 Imports System
 
 ''' <summary>
@@ -45,12 +44,12 @@ Friend Class frmPrint
         SettaggiPagina.PaperSize = FormatoPag
 
         '    imposto i bordi della pagina (Sinistra, Sopra, Sotto, Destra)
-        SettaggiPagina.Margins.Left = CInt(50)
-        SettaggiPagina.Margins.Top = CInt(50)
+        SettaggiPagina.Margins.Left = 50
+        SettaggiPagina.Margins.Top = 50
         ' Margins are in hundredths of an inch, so 50 is half an inch. The footer is drawn
         ' starting at MarginBounds.Bottom, so it lands inside this 0.3-inch band.
-        SettaggiPagina.Margins.Bottom = CInt(30)
-        SettaggiPagina.Margins.Right = CInt(50)
+        SettaggiPagina.Margins.Bottom = 30
+        SettaggiPagina.Margins.Right = 50
 
         ' Assigned after the dialog has closed, so the A5 paper and margins are in place when
         ' Print raises PrintPage.
@@ -108,8 +107,7 @@ Friend Class frmPrint
         If Stampa_A4 = True Then
             ' dimensioni foglio
 
-            Dim bounds As Object = e.PageBounds
-            Dim sngLeftMargin, sngRightMargin, sngTopMargin, sngBottomMargin As Integer
+            Dim sngLeftMargin, sngTopMargin, sngBottomMargin As Integer
 
             ' larghezza riga
             Dim strText, StrTextOut As String
@@ -124,8 +122,6 @@ Friend Class frmPrint
             Dim rectangle2 As RectangleF
             Dim lineheight As Integer
             Dim sngCurLine As Integer
-            'larghezza riga
-            Dim StrLargRiga As Integer
             Dim numchars As Integer
             Dim rectsize As SizeF
 
@@ -137,13 +133,11 @@ Friend Class frmPrint
             ' cursor moves down by a fixed multiple of lineheight. A step smaller than the text
             ' just drawn makes the next block overlap it.
             sngTopMargin = e.MarginBounds.Top
-            sngRightMargin = e.MarginBounds.Right
             sngBottomMargin = e.MarginBounds.Bottom
 
             ' The underscore rule is sized to the A4 width in the 9-point font. The A5 branch uses
             ' a shorter one.
             StrLine = "_______________________________________________________________________________________________"
-            StrLargRiga = 580
             FontInt = New Font("Times New Roman", 12, FontStyle.Bold Or FontStyle.Italic, GraphicsUnit.Point)
             Font = New Font("Times New Roman", 9, FontStyle.Italic, GraphicsUnit.Point)
             FontHead = New Font("Times New Roman", 12, FontStyle.Bold, GraphicsUnit.Point)
@@ -366,8 +360,7 @@ Friend Class frmPrint
         If Stampa_A5 = True Then
             ' dimensioni foglio
 
-            Dim bounds As Object = e.PageBounds
-            Dim sngLeftMargin, sngRightMargin, sngTopMargin, sngBottomMargin As Integer
+            Dim sngLeftMargin, sngTopMargin, sngBottomMargin As Integer
 
             ' larghezza riga
             Dim strText, StrTextOut As String
@@ -382,20 +375,16 @@ Friend Class frmPrint
             Dim rectangle3 As RectangleF
             Dim lineheight As Integer
             Dim sngCurLine As Integer
-            'larghezza riga
-            Dim StrLargRiga As Integer
             Dim numchars As Integer
             Dim rectsize As SizeF
 
 
             sngLeftMargin = e.MarginBounds.Left
             sngTopMargin = e.MarginBounds.Top
-            sngRightMargin = e.MarginBounds.Right
             sngBottomMargin = e.MarginBounds.Bottom
 
             ' Shorter rule for the narrower A5 page.
             StrLine = "________________________________________________________________________"
-            StrLargRiga = 580
             FontInt = New Font("Times New Roman", 12, FontStyle.Bold Or FontStyle.Italic, GraphicsUnit.Point)
             Font = New Font("Times New Roman", 9, FontStyle.Italic, GraphicsUnit.Point)
             FontHead = New Font("Times New Roman", 12, FontStyle.Bold, GraphicsUnit.Point)
