@@ -227,8 +227,7 @@ Friend Class frmPrint
             e.Graphics.DrawString(strText, FontNote, Brushes.DarkGreen, sngLeftMargin, sngTopMargin)
 
             sngTopMargin = sngTopMargin + (lineheight * 1) - 10
-            ' VB names are not case-sensitive, so strline is the same variable as StrLine.
-            strText = strline
+            strText = StrLine
             e.Graphics.DrawString(strText, Font, Brushes.Blue, sngLeftMargin, sngTopMargin)
             sngTopMargin = sngTopMargin + lineheight + 10
             ' *****************************************************************
@@ -339,7 +338,7 @@ Friend Class frmPrint
             e.Graphics.DrawString(strText, Font, Brushes.Crimson, sngLeftMargin, sngTopMargin)
 
             ' scrive il pié di pagina
-            strText = strline
+            strText = StrLine
             ' The footer is anchored to the bottom margin, not to the cursor, so it stays in place
             ' however much text is above it. The rule sits 20 units above it.
             e.Graphics.DrawString(strText, Font, Brushes.Crimson, sngLeftMargin, sngBottomMargin - 20)
@@ -463,7 +462,7 @@ Friend Class frmPrint
             e.Graphics.DrawString(strText, FontNote, Brushes.DarkGreen, sngLeftMargin, sngTopMargin)
 
             sngTopMargin = sngTopMargin + (lineheight * 1) - 10
-            strText = strline
+            strText = StrLine
             e.Graphics.DrawString(strText, Font, Brushes.Blue, sngLeftMargin, sngTopMargin)
 
             sngTopMargin = sngTopMargin + lineheight + 10
