@@ -119,7 +119,7 @@ Friend Class frmPrint
             Dim StrLine As String
             Dim Font, FontInt, FontHead, FontSign, FontSmall, FontNote, FontFoot As Font
             Dim rectangle As RectangleF
-            Dim rectangle2 As RectangleF
+            Dim rectangleObiettivi As RectangleF
             Dim lineheight As Integer
             Dim sngCurLine As Integer
             Dim numchars As Integer
@@ -317,10 +317,10 @@ Friend Class frmPrint
             ' paragraphs.
             strText = txtOT_PA1 + txtOT_PA2 + txtOT_PA3 + txtOT_PA4 + txtOT_PA5 + vbCrLf + txtOT_COL1 + txtOT_COL2 + txtOT_COL3 + txtOT_COL4 + txtOT_COL5 + vbCrLf + txtOT_GLI1 + txtOT_GLI2 + vbCrLf + txtOT_Met1 + txtOT_Met2 + vbCrLf + txtOT_ASP1 + txtOT_ASP2
             ' The box is 14 lines (210 units) tall. Longer goal text is clipped.
-            rectangle2 = New RectangleF(sngLeftMargin, sngTopMargin, e.MarginBounds.Width, lineheight * 14)
+            rectangleObiettivi = New RectangleF(sngLeftMargin, sngTopMargin, e.MarginBounds.Width, lineheight * 14)
             e.Graphics.MeasureString(strText, FontSign, rectsize, StrFmt, numchars, sngCurLine)
             StrTextOut = strText.Substring(0, numchars)
-            e.Graphics.DrawString(StrTextOut, FontSign, Brushes.Black, rectangle2, StrFmt)
+            e.Graphics.DrawString(StrTextOut, FontSign, Brushes.Black, rectangleObiettivi, StrFmt)
 
             sngTopMargin = sngTopMargin + lineheight * 14
 
@@ -371,7 +371,7 @@ Friend Class frmPrint
             Dim StrLine As String
             Dim Font, FontInt, FontHead, FontSign, FontSmall, FontNote, FontFoot As Font
             Dim rectangle As RectangleF
-            Dim rectangle3 As RectangleF
+            Dim rectangleObiettivi As RectangleF
             Dim lineheight As Integer
             Dim sngCurLine As Integer
             Dim numchars As Integer
@@ -546,10 +546,10 @@ Friend Class frmPrint
             sngTopMargin = sngTopMargin + lineheight
 
             strText = txtOT_PA1 + txtOT_PA2 + txtOT_PA3 + txtOT_PA4 + txtOT_PA5 + vbCrLf + txtOT_COL1 + txtOT_COL2 + txtOT_COL3 + txtOT_COL4 + txtOT_COL5 + vbCrLf + txtOT_GLI1 + txtOT_GLI2 + vbCrLf + txtOT_Met1 + txtOT_Met2 + vbCrLf + txtOT_ASP1 + txtOT_ASP2
-            rectangle3 = New RectangleF(sngLeftMargin, sngTopMargin, e.MarginBounds.Width, lineheight * 14)
+            rectangleObiettivi = New RectangleF(sngLeftMargin, sngTopMargin, e.MarginBounds.Width, lineheight * 14)
             e.Graphics.MeasureString(strText, FontSign, rectsize, StrFmt, numchars, sngCurLine)
             StrTextOut = strText.Substring(0, numchars)
-            e.Graphics.DrawString(StrTextOut, FontSign, Brushes.Black, rectangle3, StrFmt)
+            e.Graphics.DrawString(StrTextOut, FontSign, Brushes.Black, rectangleObiettivi, StrFmt)
             ' A5 has no "Commenti e prescrizioni" section. The footer follows the goals box
             ' directly.
             strText = StrLine
